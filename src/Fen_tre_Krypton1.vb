@@ -13,7 +13,7 @@ Partial Public Class Fenêtre_Krypton1
             Variables.version_actuelle = Variables._manager.Info.Version.ToString
             ' Without an overwrite flag this download fails if VersionDispo.txt remains, so the
             ' delete below must run.
-            Variables._computer.Network.DownloadFile("https://downloads.example/VerifWindows/Version.txt", "" & Application.StartupPath & "\VersionDispo.txt")
+            Variables._computer.Network.DownloadFile(System.Configuration.ConfigurationManager.AppSettings("AdresseMiseAJour"), "" & Application.StartupPath & "\VersionDispo.txt")
             Variables.version_disponible = Variables._computer.FileSystem.ReadAllText("" & Application.StartupPath & "\VersionDispo.txt", System.Text.Encoding.Default)
             If Variables.version_actuelle = "" & Variables.version_disponible & "" Then
                 notifyIcon1.BalloonTipText = "Aucune mise à jour n'est disponible"
@@ -23,7 +23,9 @@ Partial Public Class Fenêtre_Krypton1
                 notifyIcon1.BalloonTipTitle = "Attention !"
             End If
             notifyIcon1.ShowBalloonTip(1000)
-            Variables._computer.FileSystem.DeleteFile("" & Application.StartupPath & "\VersionDispo.txt", FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.DeletePermanently)
+            ' Mono's _computer.FileSystem.DeleteFile calls DeleteDirectory and throws; this form,
+            ' which Options.vb uses too, deletes the file.
+            Microsoft.VisualBasic.FileIO.FileSystem.DeleteFile("" & Application.StartupPath & "\VersionDispo.txt", FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.DeletePermanently)
         End If
     End Sub
     Public Sub options_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
