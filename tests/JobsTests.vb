@@ -104,6 +104,11 @@ Public Class JobsTests
         Assert.True(options.IsDisposed)
         Assert.Equal("0", ReadState("StateCheck2.txt"))
         Assert.Equal("1", ReadState("StateCheck3.txt"))
+        options = Variables.Options
+        options.Show()
+        Assert.False(options.kryptonCheckBox2.Checked)
+        Assert.True(options.kryptonCheckBox3.Checked)
+        options.Close()
     End Sub
 
     <Fact>
