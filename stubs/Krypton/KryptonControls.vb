@@ -44,7 +44,7 @@ Public Class HeaderValues
         End Get
         Set(value As String)
             _heading = value
-            _owner.Text = _heading & " " & _description
+            ShowText()
         End Set
     End Property
 
@@ -54,9 +54,13 @@ Public Class HeaderValues
         End Get
         Set(value As String)
             _description = value
-            _owner.Text = _heading & " " & _description
+            ShowText()
         End Set
     End Property
+
+    Private Sub ShowText()
+        _owner.Text = _heading & " " & _description
+    End Sub
 
     Public Property Image As Image
         Get
