@@ -11,9 +11,13 @@ Partial Public Class Fenêtre_Krypton1
         Variables.miseajour = Variables._computer.FileSystem.ReadAllText("" & Application.StartupPath & "\StateCheck2.txt", System.Text.Encoding.Default)
         If Variables.miseajour = "1" Then
             Variables.version_actuelle = Variables._manager.Info.Version.ToString
-            ' Without an overwrite flag this download fails if VersionDispo.txt remains, so the
-            ' delete below must run.
-            Variables._computer.Network.DownloadFile(System.Configuration.ConfigurationManager.AppSettings("AdresseMiseAJour"), "" & Application.StartupPath & "\VersionDispo.txt")
+            ' The download overwrites a VersionDispo.txt left by an interrupted run. Offline, or with
+            ' the server out of reach, it fails and the check is skipped until the next start.
+            Try
+                Variables._computer.Network.DownloadFile(System.Configuration.ConfigurationManager.AppSettings("AdresseMiseAJour"), "" & Application.StartupPath & "\VersionDispo.txt", "", "", False, 100000, True)
+            Catch ex As System.Net.WebException
+                Exit Sub
+            End Try
             Variables.version_disponible = Variables._computer.FileSystem.ReadAllText("" & Application.StartupPath & "\VersionDispo.txt", System.Text.Encoding.Default)
             If Variables.version_actuelle = "" & Variables.version_disponible & "" Then
                 notifyIcon1.BalloonTipText = "Aucune mise à jour n'est disponible"

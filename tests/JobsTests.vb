@@ -60,11 +60,16 @@ Public Class JobsTests
                 End Try
             End Sub)
         server.Start()
+        Dim failure As Exception = Nothing
         Dim balloonAfterLoad =
             Function(stateCheck2 As String) As String
                 WriteState("StateCheck2.txt", stateCheck2)
                 Dim main = Variables.Fenêtre_Krypton1
+                Dim onFailure As Threading.ThreadExceptionEventHandler = Sub(sender, e) failure = e.Exception
+                AddHandler Application.ThreadException, onFailure
                 main.Show()
+                RemoveHandler Application.ThreadException, onFailure
+                Assert.Null(failure)
                 Dim text = main.notifyIcon1.BalloonTipText
                 main.Close()
                 Return text
@@ -78,6 +83,10 @@ Public Class JobsTests
             Assert.Equal(2, requests)
             Assert.Equal("Aucune Mise à jour est disponible", balloonAfterLoad("1" & vbCrLf))
             Assert.Equal(2, requests)
+            WriteState("VersionDispo.txt", "9.9.9.9")
+            Assert.Equal("Aucune mise à jour n'est disponible", balloonAfterLoad("1"))
+            listener.Stop()
+            Assert.Equal("Aucune Mise à jour est disponible", balloonAfterLoad("1"))
         Finally
             listener.Stop()
         End Try
