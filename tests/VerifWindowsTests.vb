@@ -2,7 +2,7 @@
 ''' The program reads its state files beside the running executable, so each test writes them
 ''' there and removes them afterwards.
 ''' </summary>
-Public Class JobsTests
+Public Class VerifWindowsTests
     Implements IDisposable
 
     Private Shared Sub WriteState(name As String, text As String)
