@@ -32,7 +32,7 @@ Partial Public Class Démarrage
         Variables.Fenêtre_Krypton1.nompc.Text = Variables.nom_ordinateur
         Variables.Fenêtre_Krypton1.connexionweb.Text = Variables.connexion_internet
         ' Only the exact text "1" shows the tray icon, as the Options form reads the same file.
-        Variables.iconebarre = Variables._computer.FileSystem.ReadAllText("" & Application.StartupPath & "\StateCheck3.txt", System.Text.Encoding.Default)
+        Variables.iconebarre = Variables._computer.FileSystem.ReadAllText(Application.StartupPath & "\StateCheck3.txt", System.Text.Encoding.Default)
         Variables.Fenêtre_Krypton1.notifyIcon1.Visible = (Variables.iconebarre = "1")
         Variables.Fenêtre_Krypton1.Show()
     End Sub

@@ -28,15 +28,15 @@ Partial Public Class Options
 
     End Sub
     Public Sub quitter_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        ' A CheckState joined to a string gives its number: Checked writes "1" and Unchecked
+        ' A CheckState turned into text gives its number: Checked writes "1" and Unchecked
         ' writes "0". The load step compares against that value.
         checkbox_option_deux = kryptonCheckBox2.CheckState
         Microsoft.VisualBasic.FileIO.FileSystem.DeleteFile(Application.StartupPath + "\StateCheck2.txt", Microsoft.VisualBasic.FileIO.UIOption.OnlyErrorDialogs, Microsoft.VisualBasic.FileIO.RecycleOption.DeletePermanently)
-        _computer.FileSystem.WriteAllText(Application.StartupPath + "\StateCheck2.txt", "" & checkbox_option_deux & "", False, System.Text.Encoding.Default)
+        _computer.FileSystem.WriteAllText(Application.StartupPath + "\StateCheck2.txt", checkbox_option_deux, False, System.Text.Encoding.Default)
 
         checkbox_option_trois = kryptonCheckBox3.CheckState
         Microsoft.VisualBasic.FileIO.FileSystem.DeleteFile(Application.StartupPath + "\StateCheck3.txt", Microsoft.VisualBasic.FileIO.UIOption.OnlyErrorDialogs, Microsoft.VisualBasic.FileIO.RecycleOption.DeletePermanently)
-        _computer.FileSystem.WriteAllText(Application.StartupPath + "\StateCheck3.txt", "" & checkbox_option_trois & "", False, System.Text.Encoding.Default)
+        _computer.FileSystem.WriteAllText(Application.StartupPath + "\StateCheck3.txt", checkbox_option_trois, False, System.Text.Encoding.Default)
 
         Me.DialogResult = Windows.Forms.DialogResult.None
         Me.Close()
@@ -46,11 +46,11 @@ Partial Public Class Options
         ' Checked converts to 1, so this test passes only for Checked. Re-checking the icon box
         ' re-enables and checks the update box rather than restoring its earlier state.
         If barrecheck = "1" Then
-            kryptonCheckBox2.Enabled = "True"
-            kryptonCheckBox2.Checked = "True"
+            kryptonCheckBox2.Enabled = True
+            kryptonCheckBox2.Checked = True
         Else
-            kryptonCheckBox2.Enabled = "False"
-            kryptonCheckBox2.Checked = "False"
+            kryptonCheckBox2.Enabled = False
+            kryptonCheckBox2.Checked = False
         End If
     End Sub
 
